@@ -12,7 +12,7 @@ Public Class ShutdownTimer
         End If
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles EnterSeconds.Click
+    Private Sub EnterSeconds_Click(sender As Object, e As EventArgs) Handles EnterSeconds.Click
 
     End Sub
 
@@ -21,11 +21,11 @@ Public Class ShutdownTimer
         Shell("cmd.exe /c shutdown -a")
     End Sub
 
-    Private Sub Label1_Click_1(sender As Object, e As EventArgs) Handles Label1.Click
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ShutdownTimer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 End Class
